@@ -1,0 +1,7 @@
+''' <summary>
+''' This window's layout, a single tool strip, is defined in its designer file.
+''' </summary>
+Public Class Starter
+
+
+End Class
