@@ -20,7 +20,7 @@ Public Class MainForm
     End Sub
 
     Private Sub MediaBurnButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MediaBurnButton.MouseLeave
-        MediaBurnButton.Text = "DiskBurner"
+        MediaBurnButton.Text = "MediaBurn"
     End Sub
 
     Private Sub NotesButton_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NotesButton.MouseEnter

@@ -59,7 +59,10 @@ Public Class PlayMe
     End Sub
 
     Private Sub AddSong_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddSong.Click
-
+        ' A picked file is added as if it had been dropped on the list.
+        If OpenMediaFile.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            ListBox1_DragDrop(ListBox1, New DragEventArgs(New DataObject(DataFormats.FileDrop, OpenMediaFile.FileNames), 0, 0, 0, DragDropEffects.All, DragDropEffects.All))
+        End If
     End Sub
 
     Private Sub PlayMe_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
