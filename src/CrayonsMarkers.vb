@@ -90,7 +90,10 @@ Public Class CrayonsMarkers
         End If
     End Sub
     Private Sub CrayonsMarkersNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CrayonsMarkersNew.Click
-        ' Bitmap and graphics are replaced together so new strokes land on the image being shown.
+        ' Bitmap and graphics are replaced together so new strokes land on the image being shown; the
+        ' old ones are released first.
+        DrawGraphics.Dispose()
+        DrawBitmap.Dispose()
         DrawBitmap = New Bitmap(CrayonsMarkersEasel.Width, CrayonsMarkersEasel.Height)
         DrawGraphics = Graphics.FromImage(DrawBitmap)
         CrayonsMarkersEasel.Image = DrawBitmap

@@ -62,9 +62,9 @@ Public Class MainForm
     End Sub
 
     Private Sub MediaBurnButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MediaBurnButton.Click
-        ' This is a relative path, so it depends on the working directory the launcher was started
-        ' from.
-        Process.Start("MediaBurn.exe")
+        ' Started from the program's own folder, whatever the working directory the launcher was
+        ' started from.
+        Process.Start(My.Application.Info.DirectoryPath & "\MediaBurn.exe")
     End Sub
 
     Private Sub NotesButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NotesButton.Click
@@ -76,7 +76,7 @@ Public Class MainForm
     End Sub
 
     Private Sub SmartBrowseButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SmartBrowseButton.Click
-        Process.Start("SmartBrowse\SmartBrowse.exe")
+        Process.Start(My.Application.Info.DirectoryPath & "\SmartBrowse\SmartBrowse.exe")
     End Sub
 
     Private Sub SystemCareButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SystemCareButton.Click
@@ -132,8 +132,9 @@ Public Class MainForm
     End Sub
 
     Private Sub TurnOffComputerLogOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TurnOffComputerLogOff.Click
-        ' -l logs off the current user; the -f and -t 0 flags are kept as in the other options.
-        Process.Start("shutdown", "-l -f -t 0")
+        ' -l logs off the current user at once and takes no -t time-out; -f is kept as in the other
+        ' options.
+        Process.Start("shutdown", "-l -f")
         Close()
     End Sub
 
@@ -151,10 +152,10 @@ Public Class MainForm
     End Sub
 
     Private Sub InstantUninstall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InstantUninstall.Click
-        ' The /silent flag runs the uninstaller without its wizard pages. The relative name is
-        ' resolved against the current directory, not the executable's folder.
-        Process.Start("unins000.exe", "/silent")
-        Close()
+        ' The /silent flag runs the uninstaller, from the program's own folder, without its wizard
+        ' pages. The launcher then exits, so that its files are not in use.
+        Process.Start(My.Application.Info.DirectoryPath & "\unins000.exe", "/silent")
+        Application.Exit()
     End Sub
 
     ''' <summary>
@@ -195,6 +196,7 @@ Public Class MainForm
 
     Private Sub TrayIcon_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrayIcon.DoubleClick
         Me.Visible = True
+        TrayMenuOpen.Enabled = False
     End Sub
 
     Private Sub TrayMenuOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrayMenuOpen.Click

@@ -1,7 +1,7 @@
 Imports System.IO
 Public Class PlayMe
     ''' <summary>
-    ''' Stays Nothing until the first drop, which creates the playlist and filters by extension.
+    ''' Stays Nothing until the first drop; a new one is made on each drop until a file is listed.
     ''' </summary>
     Dim Playlist As WMPLib.IWMPPlaylist = Nothing
     Dim mediaPlaylist As WMPLib.IWMPPlaylist
@@ -16,27 +16,28 @@ Public Class PlayMe
         Dim i As Integer
 
         filenames = e.Data.GetData(DataFormats.FileDrop, False)
-        If Playlist Is Nothing Then
+        Dim format As String = ".dvr-ms .avi .mp3 .wav"
+        If ListBox1.Items.Count = 0 Then
 
             ' Later drops append to this same playlist.
             Playlist = Player.newPlaylist("myPlayList", "")
-            Dim format As String = ".dvr-ms .avi .mp3 .wav"
             For i = 0 To filenames.Length - 1
-                ' This is a substring test, so a file with no extension (empty string) also
-                ' passes.
-                If format.Contains(Path.GetExtension(filenames(i))) Then
+                ' Only these whole extensions, in any case, are listed.
+                If format.Split(" "c).Contains(Path.GetExtension(filenames(i)).ToLowerInvariant()) Then
                     ListBox1.Items.Add(Path.GetFileName(filenames(i)))
                     Playlist.appendItem(Player.newMedia(filenames(i)))
-                    ' The player is pointed at the playlist only on the first drop.
+                    ' The player is pointed at the playlist only on the first drop that lists a file.
                     Player.currentPlaylist = Playlist
                 End If
                 InfoLabel.Visible = False
             Next
         Else
-            ' Later drops add every file, with no extension check.
+            ' Later drops add the files with the same extensions.
             For i = 0 To filenames.Length - 1
-                ListBox1.Items.Add(Path.GetFileName(filenames(i)))
-                Playlist.appendItem(Player.newMedia(filenames(i)))
+                If format.Split(" "c).Contains(Path.GetExtension(filenames(i)).ToLowerInvariant()) Then
+                    ListBox1.Items.Add(Path.GetFileName(filenames(i)))
+                    Playlist.appendItem(Player.newMedia(filenames(i)))
+                End If
             Next
         End If
     End Sub

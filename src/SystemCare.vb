@@ -43,9 +43,8 @@ Public Class SystemCare
 
     Private Sub InstantSweep()
         On Error Resume Next
-        ' A relative path resolves against the current working directory, not necessarily the
-        ' folder this program runs from.
-        Dim process As System.Diagnostics.Process = System.Diagnostics.Process.Start("SystemCare\InstantSweep.exe")
+        ' The tools are found in the program's own folder, whatever the current working directory.
+        Dim process As System.Diagnostics.Process = System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\SystemCare\InstantSweep.exe")
         ' Process.Start returns Nothing if the tool is missing or fails to start; On Error Resume
         ' Next then skips both the start failure and this WaitForExit call.
         process.WaitForExit()
@@ -63,37 +62,36 @@ Public Class SystemCare
     End Sub
     Private Sub CleanUp()
         On Error Resume Next
-        Dim process As System.Diagnostics.Process = System.Diagnostics.Process.Start("SystemCare\CleanUp.exe", "-autorun")
+        Dim process As System.Diagnostics.Process = System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\SystemCare\CleanUp.exe", "-autorun")
         process.WaitForExit()
     End Sub
     Private Sub WindowsCare()
         On Error Resume Next
         ' This process is not waited on, so it runs alongside WindowsCare.exe and may outlive it.
-        System.Diagnostics.Process.Start("SystemCare\WindowsCareAutoRun.exe")
-        Dim process As System.Diagnostics.Process = System.Diagnostics.Process.Start("SystemCare\WindowsCare.exe")
+        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\SystemCare\WindowsCareAutoRun.exe")
+        Dim process As System.Diagnostics.Process = System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\SystemCare\WindowsCare.exe")
         process.WaitForExit()
     End Sub
     Private Sub JkDefrag()
         On Error Resume Next
-        Dim process As System.Diagnostics.Process = System.Diagnostics.Process.Start("SystemCare\JkDefrag.exe", "-q")
+        Dim process As System.Diagnostics.Process = System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\SystemCare\JkDefrag.exe", "-q")
         process.WaitForExit()
     End Sub
     Private Sub NTREGOPT()
         On Error Resume Next
-        ' MsgBox here has only an OK button, so the reboot run always starts once the warning is
-        ' dismissed.
-        MsgBox("WARNING: This option will force a reboot of your computer! Before continuing, please close all programs, save all work, and be prepared for an automatic shutdown on task completion.")
-        Dim process As System.Diagnostics.Process = System.Diagnostics.Process.Start("SystemCare\NTREGOPT\NTREGOPT.exe", "silent -noprogressbar -reboot")
+        ' The reboot run starts only once the warning is answered with OK; Cancel leaves it.
+        If MsgBox("WARNING: This option will force a reboot of your computer! Before continuing, please close all programs, save all work, and be prepared for an automatic shutdown on task completion.", MsgBoxStyle.OkCancel) <> MsgBoxResult.Ok Then Exit Sub
+        Dim process As System.Diagnostics.Process = System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\SystemCare\NTREGOPT\NTREGOPT.exe", "silent -noprogressbar -reboot")
         process.WaitForExit()
     End Sub
     Private Sub DelEmpty()
         On Error Resume Next
-        Dim process As System.Diagnostics.Process = System.Diagnostics.Process.Start("SystemCare\DelEmpty.exe")
+        Dim process As System.Diagnostics.Process = System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\SystemCare\DelEmpty.exe")
         process.WaitForExit()
     End Sub
 
     Private Sub SystemCare_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Gives the default focus to the button labelled as the recommended mode.
-        CleanupDefragButton.Focus()
+        CleanupDefragButton.Select()
     End Sub
 End Class

@@ -2,7 +2,8 @@ Public Class SystemCareCleanupDefragStatus
     ''' <summary>
     ''' Runs five background stages in a chain. Each RunWorkerCompleted handler runs on the UI
     ''' thread, sets the label and starts the next stage, so the tools run strictly one after
-    ''' another.
+    ''' another. Once the window has been closed (Cancel), the tool that runs is let finish and the
+    ''' chain goes straight to its last step.
     ''' </summary>
     Private Sub SystemCareCleanupDefragStatus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Show()
@@ -14,12 +15,14 @@ Public Class SystemCareCleanupDefragStatus
         ' Any failure is skipped, such as a missing executable leaving the Process as Nothing. The
         ' worker then ends normally and the chain still moves on to the next stage.
         On Error Resume Next
-        StatusLabel.Text = "Running InstantSweep"
-        ' The relative path resolves against the current working directory, which need not be the
-        ' program folder.
-        Dim InstantSweep As Process = System.Diagnostics.Process.Start("SystemCare\InstantSweep.exe")
+        SystemCareWorkerStage1.ReportProgress(0, "Running InstantSweep")
+        ' The tools are found in the program folder, whatever the current working directory.
+        Dim InstantSweep As Process = System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\SystemCare\InstantSweep.exe")
         InstantSweep.WaitForExit()
 
+    End Sub
+    Private Sub SystemCareWorkerStage1_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles SystemCareWorkerStage1.ProgressChanged
+        StatusLabel.Text = e.UserState
     End Sub
     Private Sub SystemCareWorkerStage2_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles SystemCareWorkerStage2.DoWork
         On Error Resume Next
@@ -41,33 +44,34 @@ Public Class SystemCareCleanupDefragStatus
     End Sub
     Private Sub SystemCareWorkerStage4_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles SystemCareWorkerStage4.DoWork
         On Error Resume Next
-        Dim CleanUp As Process = System.Diagnostics.Process.Start("SystemCare\CleanUp.exe", "-autorun")
+        Dim CleanUp As Process = System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\SystemCare\CleanUp.exe", "-autorun")
         CleanUp.WaitForExit()
 
     End Sub
     Private Sub SystemCareWorkerStage5_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles SystemCareWorkerStage5.DoWork
         On Error Resume Next
-        Dim JKDefrag As Process = System.Diagnostics.Process.Start("SystemCare\JkDefrag.exe", "-q")
+        Dim JKDefrag As Process = System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\SystemCare\JkDefrag.exe", "-q")
+        JKDefrag.WaitForExit()
     End Sub
     Private Sub SystemCareWorkerStage1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles SystemCareWorkerStage1.RunWorkerCompleted
         StatusLabel.Text = "Running Disk Cleanup"
-        SystemCareWorkerStage2.RunWorkerAsync()
+        If IsDisposed Then SystemCareWorkerStage5_RunWorkerCompleted(sender, e) Else SystemCareWorkerStage2.RunWorkerAsync()
     End Sub
     Private Sub SystemCareWorkerStage2_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles SystemCareWorkerStage2.RunWorkerCompleted
         StatusLabel.Text = "Running CCleaner"
-        SystemCareWorkerStage3.RunWorkerAsync()
+        If IsDisposed Then SystemCareWorkerStage5_RunWorkerCompleted(sender, e) Else SystemCareWorkerStage3.RunWorkerAsync()
     End Sub
     Private Sub SystemCareWorkerStage3_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles SystemCareWorkerStage3.RunWorkerCompleted
         StatusLabel.Text = "Running CleanUp!"
-        SystemCareWorkerStage4.RunWorkerAsync()
+        If IsDisposed Then SystemCareWorkerStage5_RunWorkerCompleted(sender, e) Else SystemCareWorkerStage4.RunWorkerAsync()
     End Sub
     Private Sub SystemCareWorkerStage4_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles SystemCareWorkerStage4.RunWorkerCompleted
         StatusLabel.Text = "Running JkDefrag"
-        SystemCareWorkerStage5.RunWorkerAsync()
+        If IsDisposed Then SystemCareWorkerStage5_RunWorkerCompleted(sender, e) Else SystemCareWorkerStage5.RunWorkerAsync()
     End Sub
     ''' <summary>
-    ''' Reached only after all five stages, since each stage is started from the previous one's
-    ''' completion.
+    ''' Reached after all five stages, since each stage is started from the previous one's
+    ''' completion, or after the running one once the window has been closed.
     ''' </summary>
     Private Sub SystemCareWorkerStage5_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles SystemCareWorkerStage5.RunWorkerCompleted
         SystemCare.CleanupButton.Enabled = True

@@ -15,14 +15,17 @@ Public Class SystemCareCleanupStatus
         ' On Error Resume Next means a tool that fails to start or is missing still ends this
         ' stage normally, so the chain moves on to the next tool.
         On Error Resume Next
-        StatusLabel.Text = "Running Instantsweep"
+        SystemCareWorkerStage1.ReportProgress(0, "Running Instantsweep")
         Dim InstantSweepProcess As Process
-        ' A relative path resolves against the process's current working directory, not
-        ' necessarily the executable's folder.
-        Dim InstantSweepProcessInfo As New ProcessStartInfo("SystemCare\InstantSweep.exe")
+        ' The tools are found in the program's own folder, whatever the current working directory.
+        Dim InstantSweepProcessInfo As New ProcessStartInfo(My.Application.Info.DirectoryPath & "\SystemCare\InstantSweep.exe")
         InstantSweepProcessInfo.WindowStyle = ProcessWindowStyle.Hidden
         InstantSweepProcess = Process.Start(InstantSweepProcessInfo)
         InstantSweepProcess.WaitForExit()
+    End Sub
+
+    Private Sub SystemCareWorkerStage1_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles SystemCareWorkerStage1.ProgressChanged
+        StatusLabel.Text = e.UserState
     End Sub
 
     Private Sub SystemCareWorkerStage2_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles SystemCareWorkerStage2.DoWork
@@ -44,32 +47,32 @@ Public Class SystemCareCleanupStatus
     Private Sub SystemCareWorkerStage4_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles SystemCareWorkerStage4.DoWork
         On Error Resume Next
         Dim CleanUpProcess As Process
-        CleanUpProcess = Process.Start("SystemCare\CleanUp.exe", "-autorun")
+        CleanUpProcess = Process.Start(My.Application.Info.DirectoryPath & "\SystemCare\CleanUp.exe", "-autorun")
         CleanUpProcess.WaitForExit()
     End Sub
 
     ''' <summary>
     ''' Each completed handler starts the next stage, so the four tools run one at a time in a fixed
-    ''' order: InstantSweep, Disk Cleanup, CCleaner, then CleanUp.
+    ''' order: InstantSweep, Disk Cleanup, CCleaner, then CleanUp. Once the window has been closed
+    ''' (Cancel), the tool that runs is let finish and the chain goes straight to its last step.
     ''' </summary>
     Private Sub SystemCareWorkerStage1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles SystemCareWorkerStage1.RunWorkerCompleted
         StatusLabel.Text = "Running Disk Cleanup"
-        SystemCareWorkerStage2.RunWorkerAsync()
+        If IsDisposed Then SystemCareWorkerStage4_RunWorkerCompleted(sender, e) Else SystemCareWorkerStage2.RunWorkerAsync()
     End Sub
 
     Private Sub SystemCareWorkerStage2_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles SystemCareWorkerStage2.RunWorkerCompleted
         StatusLabel.Text = "Running CCleaner"
-        SystemCareWorkerStage3.RunWorkerAsync()
+        If IsDisposed Then SystemCareWorkerStage4_RunWorkerCompleted(sender, e) Else SystemCareWorkerStage3.RunWorkerAsync()
     End Sub
 
     Private Sub SystemCareWorkerStage3_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles SystemCareWorkerStage3.RunWorkerCompleted
         StatusLabel.Text = "Running CleanUp!"
-        SystemCareWorkerStage4.RunWorkerAsync()
+        If IsDisposed Then SystemCareWorkerStage4_RunWorkerCompleted(sender, e) Else SystemCareWorkerStage4.RunWorkerAsync()
     End Sub
 
     ''' <summary>
-    ''' Only the last stage's completion re-enables the main screen's buttons and closes this
-    ''' window.
+    ''' Only the last step of the chain re-enables the main screen's buttons and closes this window.
     ''' </summary>
     Private Sub SystemCareWorkerStage4_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles SystemCareWorkerStage4.RunWorkerCompleted
         SystemCare.CleanupButton.Enabled = True

@@ -16,11 +16,11 @@ Public Class OutsideProgramTests
     End Sub
 
     <Fact>
-    Public Sub MediaBurnAndSmartBrowseStartTheirPrograms()
+    Public Sub MediaBurnAndSmartBrowseStartFromTheProgramFolder()
         Main.MediaBurnButton.PerformClick()
-        Assert.Equal({"MediaBurn.exe"}, Started(1))
+        Assert.Equal({Program & "MediaBurn.exe"}, Started(1))
         Main.SmartBrowseButton.PerformClick()
-        Assert.Equal({"MediaBurn.exe", "SmartBrowse/SmartBrowse.exe"}, Started(2))
+        Assert.Equal({Program & "MediaBurn.exe", Program & "SmartBrowse/SmartBrowse.exe"}, Started(2))
     End Sub
 
     <Fact>
@@ -29,7 +29,7 @@ Public Class OutsideProgramTests
             {AddressOf Main.TurnOffComputerButton.PerformButtonClick, "shutdown -s -f -t 0"},
             {AddressOf Main.TurnOffComputerShutdown.PerformClick, "shutdown -s -f -t 0"},
             {AddressOf Main.TurnOffComputerReboot.PerformClick, "shutdown -r -f -t 0"},
-            {AddressOf Main.TurnOffComputerLogOff.PerformClick, "shutdown -l -f -t 0"}}
+            {AddressOf Main.TurnOffComputerLogOff.PerformClick, "shutdown -l -f"}}
         For Each choice In choices
             InStubs()
             Main.Visible = True
@@ -51,9 +51,9 @@ Public Class OutsideProgramTests
     End Sub
 
     <Fact>
-    Public Sub InstantUninstallRunsTheUninstallerAndHides()
+    Public Sub InstantUninstallRunsTheUninstallerAndExits()
         Main.InstantUninstall.PerformClick()
-        Assert.Equal({"unins000.exe /silent"}, Started(1))
-        Assert.False(Main.Visible)
+        Assert.Equal({Program & "unins000.exe /silent"}, Started(1))
+        Assert.True(Main.IsDisposed)
     End Sub
 End Class

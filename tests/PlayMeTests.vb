@@ -20,17 +20,20 @@ Public Class PlayMeTests
     End Sub
 
     <Fact>
-    Public Sub FirstDropKeepsMediaFilesAndLaterDropsAddEvery()
+    Public Sub DropsListAndPlayOnlyMediaFiles()
         Using player As New PlayMe
             player.Show()
-            Drop(player, "/music/one.mp3", "/music/two.wav", "/music/readme.txt")
-            Assert.Equal({"one.mp3", "two.wav"}, player.ListBox1.Items.Cast(Of String)())
+            Drop(player, "/music/readme.txt")
+            Assert.Empty(player.ListBox1.Items)
+
+            Drop(player, "/music/one.mp3", "/music/TWO.WAV", "/music/notes", "/music/part.mp", "/music/readme.txt")
+            Assert.Equal({"one.mp3", "TWO.WAV"}, player.ListBox1.Items.Cast(Of String)())
             Assert.Equal(2, player.Player.currentPlaylist.count)
             Assert.False(player.InfoLabel.Visible)
 
-            Drop(player, "/music/list.txt")
-            Assert.Equal("list.txt", player.ListBox1.Items(2))
-            Assert.Equal("list", player.Player.currentPlaylist.Item(2).name)
+            Drop(player, "/music/list.txt", "/music/three.avi")
+            Assert.Equal({"one.mp3", "TWO.WAV", "three.avi"}, player.ListBox1.Items.Cast(Of String)())
+            Assert.Equal("three", player.Player.currentPlaylist.Item(2).name)
         End Using
     End Sub
 

@@ -31,12 +31,12 @@ Public Class SystemCareTests
 
     <Fact>
     Public Sub CleanupRunsItsToolsInOrder()
-        RunsToTheEnd(Care.CleanupButton, Forms().SystemCareCleanupStatus, {"SystemCare/InstantSweep.exe", "cleanmgr.exe /sagerun:1", "SystemCare/CleanUp.exe -autorun"})
+        RunsToTheEnd(Care.CleanupButton, Forms().SystemCareCleanupStatus, {Program & "SystemCare/InstantSweep.exe", "cleanmgr.exe /sagerun:1", Program & "SystemCare/CleanUp.exe -autorun"})
     End Sub
 
     <Fact>
     Public Sub CleanupAndDefragmentEndsWithJkDefrag()
-        RunsToTheEnd(Care.CleanupDefragButton, Forms().SystemCareCleanupDefragStatus, {"SystemCare/InstantSweep.exe", "cleanmgr.exe /sagerun:1", "SystemCare/CleanUp.exe -autorun", "SystemCare/JkDefrag.exe -q"})
+        RunsToTheEnd(Care.CleanupDefragButton, Forms().SystemCareCleanupDefragStatus, {Program & "SystemCare/InstantSweep.exe", "cleanmgr.exe /sagerun:1", Program & "SystemCare/CleanUp.exe -autorun", Program & "SystemCare/JkDefrag.exe -q"})
     End Sub
 
     <Fact>
@@ -44,17 +44,32 @@ Public Class SystemCareTests
         Using main As New MainForm
             main.Show()
             main.RunPCMaintenanceButton.PerformButtonClick()
-            Cancels(Forms().SystemCareCleanupStatus, 3)
+            Cancels(Forms().SystemCareCleanupStatus, 1)
             main.RunCleanup.PerformClick()
-            Cancels(Forms().SystemCareCleanupStatus, 6)
+            Cancels(Forms().SystemCareCleanupStatus, 2)
             main.RunCleanupDefrag.PerformClick()
-            Cancels(Forms().SystemCareCleanupDefragStatus, 10)
+            Cancels(Forms().SystemCareCleanupDefragStatus, 3)
         End Using
     End Sub
 
     ''' <summary>
-    ''' Cancel closes the window; the tools it started still run to the end of its chain, which is
-    ''' awaited so that they start nothing in a later test.
+    ''' Cancel closes the window at once; the tool that runs is let finish, the chain starts no
+    ''' other, and only then do the job buttons come back.
+    ''' </summary>
+    <Fact>
+    Public Sub CancelStopsTheChainAfterTheRunningTool()
+        For Each job In New Dictionary(Of Button, Form) From {{Care.CleanupButton, Forms().SystemCareCleanupStatus}, {Care.CleanupDefragButton, Forms().SystemCareCleanupDefragStatus}}
+            InStubs()
+            job.Key.PerformClick()
+            Cancels(job.Value, 1)
+            Assert.True(PumpUntil(Function() Care.CleanupButton.Enabled))
+            Assert.Equal({Program & "SystemCare/InstantSweep.exe"}, Started(1))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Cancel closes the window; the tool that runs then, InstantSweep, is awaited so that it logs
+    ''' nothing in a later test.
     ''' </summary>
     Private Sub Cancels(ByVal status As Form, ByVal starts As Integer)
         Assert.True(status.Visible)
@@ -64,13 +79,37 @@ Public Class SystemCareTests
     End Sub
 
     <Fact>
+    Public Sub RegistryDefragmentRunsOnlyAfterOk()
+        Answers(Function(box) box.CancelButton)
+        Care.RegistryDefragButton.PerformClick()
+        Assert.False(IO.File.Exists("started.log"))
+        Answers(Function(box) box.AcceptButton)
+        Care.RegistryDefragButton.PerformClick()
+        Assert.Equal({Program & "SystemCare/NTREGOPT/NTREGOPT.exe silent -noprogressbar -reboot"}, Started(1))
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next message box with the button that answer picks, as a user would.
+    ''' </summary>
+    Private Sub Answers(ByVal answer As Func(Of Form, IButtonControl))
+        Dim timer As New Timer With {.Interval = 100, .Enabled = True}
+        AddHandler timer.Tick, Sub()
+                                   Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(form) form.Modal)
+                                   If box IsNot Nothing Then
+                                       timer.Dispose()
+                                       answer(box).PerformClick()
+                                   End If
+                               End Sub
+    End Sub
+
+    <Fact>
     Public Sub WindowsCareAndDelEmptyStartTheirTools()
         Care.WindowsCareButton.PerformClick()
         Dim tools() As String = Started(2)
         Array.Sort(tools)
-        Assert.Equal({"SystemCare/WindowsCare.exe", "SystemCare/WindowsCareAutoRun.exe"}, tools)
+        Assert.Equal({Program & "SystemCare/WindowsCare.exe", Program & "SystemCare/WindowsCareAutoRun.exe"}, tools)
         Care.DelEmptyButton.PerformClick()
-        Assert.Equal("SystemCare/DelEmpty.exe", Started(3)(2))
+        Assert.Equal(Program & "SystemCare/DelEmpty.exe", Started(3)(2))
         Assert.All(JobButtons(), Sub(button) Assert.True(button.Enabled))
     End Sub
 End Class

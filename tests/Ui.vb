@@ -9,6 +9,12 @@ Module Ui
     Private ReadOnly StubsFolder As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs"))
 
     ''' <summary>
+    ''' The program's own folder, where the build copies the stand-ins of the tools it starts from
+    ''' there.
+    ''' </summary>
+    Public ReadOnly Program As String = Global.SnapSuite_2009.My.Application.Info.DirectoryPath & "/"
+
+    ''' <summary>
     ''' Makes stubs/ the current folder and puts it first on PATH, as the README's start does, so
     ''' that every program the suite starts is a stand-in; then empties started.log.
     ''' </summary>
