@@ -16,14 +16,14 @@ Public Class PlayMe
         Dim i As Integer
 
         filenames = e.Data.GetData(DataFormats.FileDrop, False)
-        Dim format As String = ".dvr-ms .avi .mp3 .wav"
+        Dim format() As String = ".dvr-ms .avi .mp3 .wav".Split(" "c)
         If ListBox1.Items.Count = 0 Then
 
             ' Later drops append to this same playlist.
             Playlist = Player.newPlaylist("myPlayList", "")
             For i = 0 To filenames.Length - 1
                 ' Only these whole extensions, in any case, are listed.
-                If format.Split(" "c).Contains(Path.GetExtension(filenames(i)).ToLowerInvariant()) Then
+                If format.Contains(Path.GetExtension(filenames(i)).ToLowerInvariant()) Then
                     ListBox1.Items.Add(Path.GetFileName(filenames(i)))
                     Playlist.appendItem(Player.newMedia(filenames(i)))
                     ' The player is pointed at the playlist only on the first drop that lists a file.
@@ -34,7 +34,7 @@ Public Class PlayMe
         Else
             ' Later drops add the files with the same extensions.
             For i = 0 To filenames.Length - 1
-                If format.Split(" "c).Contains(Path.GetExtension(filenames(i)).ToLowerInvariant()) Then
+                If format.Contains(Path.GetExtension(filenames(i)).ToLowerInvariant()) Then
                     ListBox1.Items.Add(Path.GetFileName(filenames(i)))
                     Playlist.appendItem(Player.newMedia(filenames(i)))
                 End If
