@@ -105,6 +105,7 @@ Public Class CrayonsMarkers
         If SaveState = Windows.Forms.DialogResult.OK Then
             CrayonsMarkersEasel.Image.Save(SaveFileDialog1.FileName)
         End If
+        SaveFileDialog1.Dispose()
     End Sub
 
 End Class
