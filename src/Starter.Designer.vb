@@ -26,31 +26,31 @@ Partial Class Starter
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.Text = "Starter"
     End Sub
-    Friend WithEvents PlayMeMenu As System.Windows.Forms.ToolStrip
+    Friend WithEvents StarterMenu As System.Windows.Forms.ToolStrip
 
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Starter))
-        Me.PlayMeMenu = New System.Windows.Forms.ToolStrip
+        Me.StarterMenu = New System.Windows.Forms.ToolStrip
         Me.SuspendLayout()
         '
-        'PlayMeMenu
+        'StarterMenu
         '
-        Me.PlayMeMenu.BackColor = System.Drawing.Color.Teal
-        Me.PlayMeMenu.BackgroundImage = CType(resources.GetObject("PlayMeMenu.BackgroundImage"), System.Drawing.Image)
-        Me.PlayMeMenu.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.PlayMeMenu.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PlayMeMenu.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.PlayMeMenu.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.PlayMeMenu.Location = New System.Drawing.Point(0, 0)
-        Me.PlayMeMenu.Name = "PlayMeMenu"
-        Me.PlayMeMenu.Size = New System.Drawing.Size(784, 25)
-        Me.PlayMeMenu.TabIndex = 5
-        Me.PlayMeMenu.Text = "MediaControl Menu"
+        Me.StarterMenu.BackColor = System.Drawing.Color.Teal
+        Me.StarterMenu.BackgroundImage = CType(resources.GetObject("StarterMenu.BackgroundImage"), System.Drawing.Image)
+        Me.StarterMenu.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.StarterMenu.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StarterMenu.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.StarterMenu.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.StarterMenu.Location = New System.Drawing.Point(0, 0)
+        Me.StarterMenu.Name = "StarterMenu"
+        Me.StarterMenu.Size = New System.Drawing.Size(784, 25)
+        Me.StarterMenu.TabIndex = 5
+        Me.StarterMenu.Text = "MediaControl Menu"
         '
         'Starter
         '
         Me.ClientSize = New System.Drawing.Size(784, 564)
-        Me.Controls.Add(Me.PlayMeMenu)
+        Me.Controls.Add(Me.StarterMenu)
         Me.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
