@@ -4,7 +4,7 @@ Public Class SystemCareCleanupStatus
     ''' The window is shown and focused before the first stage starts, so it is on screen while the
     ''' tools run.
     ''' </summary>
-    Private Sub SystemCareStatus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SystemCareCleanupStatus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Show()
         Me.Focus()
         SystemCareWorkerStage1.RunWorkerAsync()
