@@ -101,8 +101,7 @@ Public Class CrayonsMarkers
     Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
         Dim SaveFileDialog1 As New SaveFileDialog
         SaveFileDialog1.Filter = "Image files (*.jpg)|*.jpg"
-        Dim SaveState As DialogResult = SaveFileDialog1.ShowDialog(Me)
-        If SaveState = Windows.Forms.DialogResult.OK Then
+        If SaveFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             CrayonsMarkersEasel.Image.Save(SaveFileDialog1.FileName)
         End If
         SaveFileDialog1.Dispose()
