@@ -83,16 +83,13 @@ Public Class PlayMe
     Private Sub Fill_listview1()
 
         Dim intCount As Integer
-        Dim media As WMPLib.IWMPMedia
 
         ' Cleared first so that a refill does not duplicate entries.
         ListView1.Items.Clear()
 
         For intCount = 0 To mediaPlaylist.count - 1
 
-            media = mediaPlaylist.Item(intCount)
-
-            ListView1.Items.Add(media.name)
+            ListView1.Items.Add(mediaPlaylist.Item(intCount).name)
 
         Next
 
